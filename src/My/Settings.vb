@@ -1,0 +1,14 @@
+Namespace My
+
+    Partial Friend NotInheritable Class MySettings
+
+        ' Mono saves a setting still at its default as an empty value unless it was set.
+        Private Sub MySettings_SettingsSaving(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            For Each setting As System.Configuration.SettingsProperty In Me.Properties
+                Me(setting.Name) = Me(setting.Name)
+            Next
+        End Sub
+
+    End Class
+
+End Namespace
