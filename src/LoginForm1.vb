@@ -36,6 +36,7 @@ Public Class LoginForm1
         saltyBytes = System.Text.Encoding.Unicode.GetBytes(saltyPassword)
         shaCryptoProv = New System.Security.Cryptography.SHA1CryptoServiceProvider
         saltedHashedBytes = shaCryptoProv.ComputeHash(saltyBytes)
+        shaCryptoProv.Dispose()
         enteredPW = System.Convert.ToBase64String(saltedHashedBytes)
         Return (enteredPW = thePassword)
 
