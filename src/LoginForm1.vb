@@ -54,10 +54,7 @@ Public Class LoginForm1
 
     Private Function GetSalt(ByVal username As String) As String
         If Trim(username).ToLower = My.Settings.use Then
-            Dim combinedsalt As String
-            combinedsalt = My.Settings.sugar + My.Settings.spice
-            Return combinedsalt
-
+            Return My.Settings.sugar + My.Settings.spice
         Else
             Return ""
         End If
